@@ -1,7 +1,7 @@
 Public Class mainPage
 
     Private Sub callCategories()
-        Dim pictureBox1 As New dDepartments
+        Dim pictureBox1 As New ItemPickCategories
         pictureBox1.Activate()
         Dim result As DialogResult = pictureBox1.ShowDialog()
 
