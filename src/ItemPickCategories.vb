@@ -91,8 +91,8 @@ Public Class ItemPickCategories
         ' Flag OK and close the form
         bOK = True
         ' bOK is set before closing, so whatever reads it after the form closes sees True only
-        ' when Back was used.
-        Me.Close()
+        ' when Back was used. Closing with OK lets the main page take the order.
+        Me.DialogResult = DialogResult.OK
     End Sub
     Private Sub ItemPickCategories_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Reset on every load, so closing the window any other way leaves bOK False.
