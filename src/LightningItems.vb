@@ -163,6 +163,12 @@ Public Class LightningItems
         cOrderDetails.iLightItemCount = CalcAmount()
     End Sub
 
+    Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
+        Dim frm As New UpdateLightning
+        frm.Activate() : frm.ShowDialog()
+        UpdateFields()
+    End Sub
+
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         BackToMain()
         bOK = True

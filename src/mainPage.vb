@@ -5,23 +5,60 @@ Public Class mainPage
         pictureBox1.Activate()
         Dim result As DialogResult = pictureBox1.ShowDialog()
 
-        If result = Windows.Forms.DialogResult.OK Then ' only update department descriptions on OK
-            LightingDiscount.Text = glbls.cDiscountDetails.iLightingDiscount & "%"
-            ElectricityDiscount.Text = glbls.cDiscountDetails.iCarpenteryDiscount & "%"
-            PlumbingDiscount.Text = glbls.cDiscountDetails.iPlumbingDiscount & "%"
-            LightingItems.Text = glbls.cOrderDetails.iLightItemCount 'lighting
-            LightingSum.Text = glbls.cOrderDetails.iLightSumBefore
-            PlumbingItems.Text = glbls.cOrderDetails.iPlumbingItemCount 'plumbing
-            PlumbingSum.Text = glbls.cOrderDetails.iPlumbingBefore
-            electricityitems.Text = glbls.cOrderDetails.iCapenterItemCount 'carpentry
-            ElectricitySum.Text = glbls.cOrderDetails.iCarpenterBefore
-            UpdateDepartments()
-            ' This runs after UpdateDepartments so that the regular-item sum and count from the
-            ' text boxes are stored last.
-            glbls.cOrderDetails.SetGeneral(txtRegSum.Text, txtRegAmount.Text)
+        If result = Windows.Forms.DialogResult.OK Then ShowOrder() ' only update department descriptions on OK
 
-        End If
+    End Sub
 
+    ''' <summary>
+    ''' Shows the department discounts and the order that the item forms handed to cOrderDetails.
+    ''' </summary>
+    Private Sub ShowOrder()
+        LightingDiscount.Text = glbls.cDiscountDetails.iLightingDiscount & "%"
+        ElectricityDiscount.Text = glbls.cDiscountDetails.iCarpenteryDiscount & "%"
+        PlumbingDiscount.Text = glbls.cDiscountDetails.iPlumbingDiscount & "%"
+        LightingItems.Text = glbls.cOrderDetails.iLightItemCount 'lighting
+        LightingSum.Text = glbls.cOrderDetails.iLightSumBefore
+        PlumbingItems.Text = glbls.cOrderDetails.iPlumbingItemCount 'plumbing
+        PlumbingSum.Text = glbls.cOrderDetails.iPlumbingBefore
+        electricityitems.Text = glbls.cOrderDetails.iCapenterItemCount 'carpentry
+        ElectricitySum.Text = glbls.cOrderDetails.iCarpenterBefore
+        UpdateDepartments()
+        ' This runs after UpdateDepartments so that the regular-item sum and count from the
+        ' text boxes are stored last.
+        glbls.cOrderDetails.SetGeneral(txtRegSum.Text, txtRegAmount.Text)
+    End Sub
+
+    Private Sub callItems(frm As Form)
+        frm.Activate() : frm.ShowDialog()
+        ' The item forms set bOK only when they close with OK.
+        If glbls.bOK Then ShowOrder()
+    End Sub
+
+    Private Sub LightingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LightingToolStripMenuItem.Click
+        callItems(New LightningItems)
+    End Sub
+
+    Private Sub PlumbingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlumbingToolStripMenuItem.Click
+        callItems(New PlumbingItems)
+    End Sub
+
+    Private Sub CarpernteryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CarpernteryToolStripMenuItem.Click
+        callItems(New CarpentaryItems)
+    End Sub
+
+    Private Sub UpdateLightingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateLightingToolStripMenuItem.Click
+        Dim frm As New UpdateLightning
+        frm.Activate() : frm.ShowDialog()
+    End Sub
+
+    Private Sub UpdateCarpenteryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateCarpenteryToolStripMenuItem.Click
+        Dim frm As New CarpenteryUpdate
+        frm.Activate() : frm.ShowDialog()
+    End Sub
+
+    Private Sub UpdatePlumbingToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles UpdatePlumbingToolStripMenuItem1.Click
+        Dim frm As New UpdatePlumbing
+        frm.Activate() : frm.ShowDialog()
     End Sub
 
     Private Sub SetCategories_Click(sender As Object, e As EventArgs) Handles SetCategories.Click
