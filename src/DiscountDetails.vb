@@ -150,9 +150,9 @@ Public Class DiscountDetails
             If iItemCount < iItemsLowThreshold Then
                 iItemDiscount = False
             ElseIf iItemCount < iItemsHighThreshold Then
-                iItemDiscount = iItemsLowThreshold
+                iItemDiscount = iItemsLowDiscount
             Else
-                iItemDiscount = iItemsHighThreshold
+                iItemDiscount = iItemHighDiscount
             End If
         End If
         Return CheckItemDiscount

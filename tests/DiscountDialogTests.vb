@@ -4,7 +4,7 @@ Public Class DiscountDialogTests
     ''' Set Special Discount with the check box and percentage given, then OK, or Cancel when a
     ''' message refuses the entry; returns that message.
     ''' </summary>
-    Private Function SetSpecial(main As mainPage, special As Boolean, percent As String) As String
+    Friend Shared Function SetSpecial(main As mainPage, special As Boolean, percent As String) As String
         Dim refused As String = Nothing
         Answer(Of SetSale)(Sub(s)
                                s.chkSpecial.Checked = special : s.txtSpecialPercent.Text = percent
