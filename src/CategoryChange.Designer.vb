@@ -19,14 +19,14 @@ Partial Class CategoryChange
         '
         'txtDiscount
         '
-        Me.txtDiscount.Location = New System.Drawing.Point(170, 12)
+        Me.txtDiscount.Location = New System.Drawing.Point(185, 12)
         Me.txtDiscount.Name = "txtDiscount"
         Me.txtDiscount.Size = New System.Drawing.Size(60, 20)
         Me.txtDiscount.TabIndex = 0
         '
         'btnOK
         '
-        Me.btnOK.Location = New System.Drawing.Point(90, 50)
+        Me.btnOK.Location = New System.Drawing.Point(105, 50)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(62, 22)
         Me.btnOK.TabIndex = 1
@@ -36,7 +36,7 @@ Partial Class CategoryChange
         'btnCancel
         '
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnCancel.Location = New System.Drawing.Point(168, 50)
+        Me.btnCancel.Location = New System.Drawing.Point(183, 50)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(62, 22)
         Me.btnCancel.TabIndex = 2
@@ -47,7 +47,7 @@ Partial Class CategoryChange
         '
         Me.AcceptButton = Me.btnOK
         Me.CancelButton = Me.btnCancel
-        Me.ClientSize = New System.Drawing.Size(250, 85)
+        Me.ClientSize = New System.Drawing.Size(265, 85)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.txtDiscount)
         Me.Controls.Add(Me.btnOK)

@@ -46,19 +46,20 @@ Public Class mainPage
         callItems(New CarpentaryItems)
     End Sub
 
-    Private Sub UpdateLightingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateLightingToolStripMenuItem.Click
-        Dim frm As New UpdateLightning
+    Private Sub callUpdate(frm As Form)
         frm.Activate() : frm.ShowDialog()
+    End Sub
+
+    Private Sub UpdateLightingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateLightingToolStripMenuItem.Click
+        callUpdate(New UpdateLightning)
     End Sub
 
     Private Sub UpdateCarpenteryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateCarpenteryToolStripMenuItem.Click
-        Dim frm As New CarpenteryUpdate
-        frm.Activate() : frm.ShowDialog()
+        callUpdate(New CarpenteryUpdate)
     End Sub
 
     Private Sub UpdatePlumbingToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles UpdatePlumbingToolStripMenuItem1.Click
-        Dim frm As New UpdatePlumbing
-        frm.Activate() : frm.ShowDialog()
+        callUpdate(New UpdatePlumbing)
     End Sub
 
     Private Sub SetCategories_Click(sender As Object, e As EventArgs) Handles SetCategories.Click

@@ -22,13 +22,6 @@ Public Class CalculateTests
         Return {main.sum.Text, main.discount.Text, main.SumAfterDiscount.Text}
     End Function
 
-    Private Shared Function StartWithFansAndWrenches() As mainPage
-        Dim main = StartMain()
-        Answer(Of ItemPickCategories)(AddressOf OrderTests.OrderFansAndWrenches)
-        main.SetCategories.PerformClick()
-        Return main
-    End Function
-
     <Fact>
     Sub SetDiscountsRefusesBadEntriesAndShowsGoodOnes()
         Using main = StartMain()
@@ -58,7 +51,7 @@ Public Class CalculateTests
 
     <Fact>
     Sub CalculateAddsMembershipOnTopOfTheOtherDiscounts()
-        Using main = StartWithFansAndWrenches()
+        Using main = OrderTests.StartWithFansAndWrenches()
             Assert.Equal({"Sum: 1920", "Discount: 278", "Total: 1642"}, Totals(main))
             main.membership.Checked = True
             Assert.Equal({"Sum: 1920", "Discount: 442", "Total: 1478"}, Totals(main))
@@ -67,7 +60,7 @@ Public Class CalculateTests
 
     <Fact>
     Sub CalculateWithASpecialSaleTakesOnlyItsPercentage()
-        Using main = StartWithFansAndWrenches()
+        Using main = OrderTests.StartWithFansAndWrenches()
             DiscountDialogTests.SetSpecial(main, True, "15")
             Assert.Equal({"sum: 1920", "Discount: 288", "Total: 1632"}, Totals(main))
             Assert.Equal({"sum: 1920", "Discount: 288", "Total: 1632"}, {main.lSumSpecial.Text, main.lDiscountSpecial.Text, main.lTotalSpecial.Text})

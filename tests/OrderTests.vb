@@ -4,11 +4,21 @@ Public Class OrderTests
     ''' In the Departments dialog: 3 × "Ceiling fan with light" in Lighting and 2 × "Wrench" in
     ''' Plumbing, then Back.
     ''' </summary>
-    Friend Shared Sub OrderFansAndWrenches(d As ItemPickCategories)
+    Private Shared Sub OrderFansAndWrenches(d As ItemPickCategories)
         Buy(Of LightningItems)(d.Lighting, 1, "3")
         Buy(Of PlumbingItems)(d.Plumbing, 4, "2")
         d.Back.PerformClick()
     End Sub
+
+    ''' <summary>
+    ''' Starts the main page and orders fans and wrenches through Select Items.
+    ''' </summary>
+    Friend Shared Function StartWithFansAndWrenches() As mainPage
+        Dim main = StartMain()
+        Answer(Of ItemPickCategories)(AddressOf OrderFansAndWrenches)
+        main.SetCategories.PerformClick()
+        Return main
+    End Function
 
     Private Shared Function Summary(main As mainPage) As String()
         Return {main.LightingItems.Text, main.LightingSum.Text, main.LightingDiscount.Text, main.LightingTotal.Text,
@@ -18,18 +28,14 @@ Public Class OrderTests
 
     <Fact>
     Sub SelectItemsHandsTheOrderToTheMainPage()
-        Using main = StartMain()
-            Answer(Of ItemPickCategories)(AddressOf OrderFansAndWrenches)
-            main.SetCategories.PerformClick()
+        Using main = StartWithFansAndWrenches()
             Assert.Equal({"3", "1560", "10%", "1404", "2", "360", "10%", "324", "0", "0"}, Summary(main))
         End Using
     End Sub
 
     <Fact>
     Sub ByDepartmentMenuTakesAChangedDiscountOnBack()
-        Using main = StartMain()
-            Answer(Of ItemPickCategories)(AddressOf OrderFansAndWrenches)
-            main.SetCategories.PerformClick()
+        Using main = StartWithFansAndWrenches()
             Answer(Of ItemPickCategories)(Sub(d)
                                               Answer(Of CategoryChange)(Sub(c)
                                                                             c.txtDiscount.Text = "20"
