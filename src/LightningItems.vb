@@ -47,54 +47,53 @@ Public Class LightningItems
 
     Private Sub txtItem1_TextChanged(sender As Object, e As EventArgs) Handles txtItem1.TextChanged
         lTotel1.Text = CalcTotal(txtItem1.Text, lItem1.Text)
-        ' A non-numeric or empty box shows a total of 0 but leaves the stored amount at its last
-        ' numeric value.
-        If IsNumeric(txtItem1.Text) Then cItems.cLight(1).iAmount = txtItem1.Text
+        ' A non-numeric or empty box shows a total of 0 and stores an amount of 0.
+        If IsNumeric(txtItem1.Text) Then cItems.cLight(1).iAmount = txtItem1.Text Else cItems.cLight(1).iAmount = 0
     End Sub
 
     Private Sub txtItem2_TextChanged(sender As Object, e As EventArgs) Handles txtItem2.TextChanged
         lTotel2.Text = CalcTotal(txtItem2.Text, lItem2.Text)
-        If IsNumeric(txtItem2.Text) Then cItems.cLight(2).iAmount = txtItem2.Text
+        If IsNumeric(txtItem2.Text) Then cItems.cLight(2).iAmount = txtItem2.Text Else cItems.cLight(2).iAmount = 0
     End Sub
 
     Private Sub txtItem3_TextChanged(sender As Object, e As EventArgs) Handles txtItem3.TextChanged
         lTotel3.Text = CalcTotal(txtItem3.Text, lItem3.Text)
-        If IsNumeric(txtItem3.Text) Then cItems.cLight(3).iAmount = txtItem3.Text
+        If IsNumeric(txtItem3.Text) Then cItems.cLight(3).iAmount = txtItem3.Text Else cItems.cLight(3).iAmount = 0
     End Sub
 
     Private Sub txtItem4_TextChanged(sender As Object, e As EventArgs) Handles txtItem4.TextChanged
         lTotel4.Text = CalcTotal(txtItem4.Text, lItem4.Text)
-        If IsNumeric(txtItem4.Text) Then cItems.cLight(4).iAmount = txtItem4.Text
+        If IsNumeric(txtItem4.Text) Then cItems.cLight(4).iAmount = txtItem4.Text Else cItems.cLight(4).iAmount = 0
     End Sub
 
     Private Sub txtItem5_TextChanged(sender As Object, e As EventArgs) Handles txtItem5.TextChanged
         lTotel5.Text = CalcTotal(txtItem5.Text, lItem5.Text)
-        If IsNumeric(txtItem5.Text) Then cItems.cLight(5).iAmount = txtItem5.Text
+        If IsNumeric(txtItem5.Text) Then cItems.cLight(5).iAmount = txtItem5.Text Else cItems.cLight(5).iAmount = 0
     End Sub
 
     Private Sub txtItem6_TextChanged(sender As Object, e As EventArgs) Handles txtItem6.TextChanged
         lTotel6.Text = CalcTotal(txtItem6.Text, lItem6.Text)
-        If IsNumeric(txtItem6.Text) Then cItems.cLight(6).iAmount = txtItem6.Text
+        If IsNumeric(txtItem6.Text) Then cItems.cLight(6).iAmount = txtItem6.Text Else cItems.cLight(6).iAmount = 0
     End Sub
 
     Private Sub txtItem7_TextChanged(sender As Object, e As EventArgs) Handles txtItem7.TextChanged
         lTotel7.Text = CalcTotal(txtItem7.Text, lItem7.Text)
-        If IsNumeric(txtItem7.Text) Then cItems.cLight(7).iAmount = txtItem7.Text
+        If IsNumeric(txtItem7.Text) Then cItems.cLight(7).iAmount = txtItem7.Text Else cItems.cLight(7).iAmount = 0
     End Sub
 
     Private Sub txtItem8_TextChanged(sender As Object, e As EventArgs) Handles txtItem8.TextChanged
         lTotel8.Text = CalcTotal(txtItem8.Text, lItem8.Text)
-        If IsNumeric(txtItem8.Text) Then cItems.cLight(8).iAmount = txtItem8.Text
+        If IsNumeric(txtItem8.Text) Then cItems.cLight(8).iAmount = txtItem8.Text Else cItems.cLight(8).iAmount = 0
     End Sub
 
     Private Sub txtItem9_TextChanged(sender As Object, e As EventArgs) Handles txtItem9.TextChanged
         lTotel9.Text = CalcTotal(txtItem9.Text, lItem9.Text)
-        If IsNumeric(txtItem9.Text) Then cItems.cLight(9).iAmount = txtItem9.Text
+        If IsNumeric(txtItem9.Text) Then cItems.cLight(9).iAmount = txtItem9.Text Else cItems.cLight(9).iAmount = 0
     End Sub
 
     Private Sub txtItem10_TextChanged(sender As Object, e As EventArgs) Handles txtItem10.TextChanged
         lTotel10.Text = CalcTotal(txtItem10.Text, lItem10.Text)
-        If IsNumeric(txtItem10.Text) Then cItems.cLight(10).iAmount = txtItem10.Text
+        If IsNumeric(txtItem10.Text) Then cItems.cLight(10).iAmount = txtItem10.Text Else cItems.cLight(10).iAmount = 0
     End Sub
     ''' <summary>
     ''' Multiplies a quantity by a price, both taken as text. Quantity "3" at price "520" gives

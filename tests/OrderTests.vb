@@ -78,4 +78,17 @@ Public Class OrderTests
             Assert.True(bOK)
         End Using
     End Sub
+
+    <Fact>
+    Sub ClearingAQuantityTakesTheItemOutOfTheStoredOrder()
+        Using main = StartMain()
+            For Each items As Form In {New LightningItems, New CarpentaryItems, New PlumbingItems}
+                items.Show()
+                items.Controls("txtItem1").Text = "3"
+                items.Controls("txtItem1").Text = ""
+                items.Close()
+            Next
+            Assert.Equal({0UI, 0UI, 0UI}, {cItems.cLight(1).iAmount, cItems.cCarpentry(1).iAmount, cItems.cPlumnbing(1).iAmount})
+        End Using
+    End Sub
 End Class
