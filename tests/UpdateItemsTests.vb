@@ -57,4 +57,16 @@ Public Class UpdateItemsTests
             Assert.Equal("120", price)
         End Using
     End Sub
+
+    <Fact>
+    Sub UpdateFormsKeepThePriceWhenANumberIsTooLarge()
+        Using main = StartMain()
+            For Each update As Form In {New UpdateLightning, New UpdatePlumbing, New CarpenteryUpdate}
+                update.Show()
+                update.Controls("tPrice1").Text = "99999999999"
+                CType(update.Controls("btnOK"), Button).PerformClick()
+            Next
+            Assert.Equal({520, 75, 75}, {cItems.cLight(1).iPrice, cItems.cPlumnbing(1).iPrice, cItems.cCarpentry(1).iPrice})
+        End Using
+    End Sub
 End Class
