@@ -105,9 +105,9 @@ Public Class DiscountDetails
         If iItemDiscount < iItemsLowThreshold Then
             iItemDiscount = False
         ElseIf iItemDiscount < iItemsHighThreshold Then
-            iItemDiscount = iItemsLowThreshold
+            iItemDiscount = iItemsLowDiscount
         Else
-            iItemDiscount = iItemsHighThreshold
+            iItemDiscount = iItemHighDiscount
         End If
     End Sub
 
@@ -116,7 +116,7 @@ Public Class DiscountDetails
     ''' </summary>
     ''' <param name="iItemCount"></param>
     ''' <returns>
-    ''' 1 if the high threshold or high discount is not greater than the low one
+    ''' 1 if the high threshold or high discount is less than the low one
     ''' 2 if an %age is greater than 50
     ''' 3 if the item discount has been set correctly</returns>
     Public Function CheckItemDiscount(iItemCount As Integer) As Integer
@@ -129,9 +129,9 @@ Public Class DiscountDetails
             iItemHighDiscount = iItemsLowDiscount
         End If
 
-        'if the high threshold is less than or equal to the low threshold
-        'or the high discount is less than or equal to the low discount set check to 1
-        If iItemsHighThreshold <= iItemsLowThreshold Or iItemHighDiscount <= iItemsLowDiscount Then
+        'if the high threshold is less than the low threshold
+        'or the high discount is less than the low discount set check to 1
+        If iItemsHighThreshold < iItemsLowThreshold Or iItemHighDiscount < iItemsLowDiscount Then
             check = False
             CheckItemDiscount = 1
         End If

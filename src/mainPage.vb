@@ -141,10 +141,10 @@ Public Class mainPage
         Dim CarperntryItemCount As Integer
         Dim PlumbingItemCount As Integer
 
-        ' The counts are read back from the labels that callCategories fills, and the text is
-        ' converted implicitly to Integer.
+        ' The department counts are read back from the labels that callCategories fills, and the
+        ' text is converted implicitly to Integer.
         LightingItemCount = LightingItems.Text
-        GenItemCount = txtRegAmount.Text
+        GenItemCount = glbls.cOrderDetails.iGenItemCount
         CarperntryItemCount = electricityitems.Text
         PlumbingItemCount = PlumbingItems.Text
         glbls.cOrderDetails.iTotalItemCount = GenItemCount + LightingItemCount + CarperntryItemCount + PlumbingItemCount

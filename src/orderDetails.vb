@@ -55,7 +55,7 @@ Public Class orderDetails
     End Sub
 
     Sub SetGeneral(sGenSum As String, sGencount As String)
-        iGenItemCount = sGencount
+        If IsNumeric(sGencount) Then iGenItemCount = sGencount Else iGenItemCount = 0
         iGenItemSum = sGenSum
 
         iSumNoDiscount = iGenItemSum + iLightSumBefore + iPlumbingBefore + iCarpenterBefore

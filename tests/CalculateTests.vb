@@ -46,6 +46,9 @@ Public Class CalculateTests
             main.SetCategories.PerformClick()
             Assert.Equal({"Sum: 620", "Discount: 89", "Total: 531"}, Totals(main))
             Assert.Equal("Number of Items: 4", main.ItemNumber.Text)
+            ' Both tiers at the same percentage still give it.
+            EnterDiscounts(main, "5", "3", "5", "8", "10")
+            Assert.Equal({"Sum: 620", "Discount: 89", "Total: 531"}, Totals(main))
         End Using
     End Sub
 
@@ -64,6 +67,14 @@ Public Class CalculateTests
             DiscountDialogTests.SetSpecial(main, True, "15")
             Assert.Equal({"sum: 1920", "Discount: 288", "Total: 1632"}, Totals(main))
             Assert.Equal({"sum: 1920", "Discount: 288", "Total: 1632"}, {main.lSumSpecial.Text, main.lDiscountSpecial.Text, main.lTotalSpecial.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Sub CalculateCountsAnEmptyRegularItemCountAsNone()
+        Using main = OrderTests.StartWithFansAndWrenches()
+            main.txtRegAmount.Text = ""
+            Assert.Equal({"Sum: 1920", "Discount: 278", "Total: 1642"}, Totals(main))
         End Using
     End Sub
 End Class
