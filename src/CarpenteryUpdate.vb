@@ -109,43 +109,43 @@ Public Class CarpenteryUpdate
         ' IsNumeric also accepts decimals and exponents, which CInt rounds to even, so 12.5
         ' becomes 12 and 13.5 becomes 14. Blank or non-numeric text, or a number outside the
         ' Integer range, leaves the previous price unchanged.
-        If (IsNumeric(tPrice1.Text) = True AndAlso Math.Abs(CDbl(tPrice1.Text)) <= Integer.MaxValue) Then iPrice(1) = CInt(tPrice1.Text)
+        If (FitsInteger(tPrice1.Text) = True) Then iPrice(1) = CInt(tPrice1.Text)
     End Sub
 
     Private Sub tPrice2_TextChanged(sender As Object, e As EventArgs) Handles tPrice2.TextChanged
-        If (IsNumeric(tPrice2.Text) = True AndAlso Math.Abs(CDbl(tPrice2.Text)) <= Integer.MaxValue) Then iPrice(2) = CInt(tPrice2.Text)
+        If (FitsInteger(tPrice2.Text) = True) Then iPrice(2) = CInt(tPrice2.Text)
     End Sub
 
     Private Sub tPrice3_TextChanged(sender As Object, e As EventArgs) Handles tPrice3.TextChanged
-        If (IsNumeric(tPrice3.Text) = True AndAlso Math.Abs(CDbl(tPrice3.Text)) <= Integer.MaxValue) Then iPrice(3) = CInt(tPrice3.Text)
+        If (FitsInteger(tPrice3.Text) = True) Then iPrice(3) = CInt(tPrice3.Text)
     End Sub
 
     Private Sub tPrice4_TextChanged(sender As Object, e As EventArgs) Handles tPrice4.TextChanged
-        If (IsNumeric(tPrice4.Text) = True AndAlso Math.Abs(CDbl(tPrice4.Text)) <= Integer.MaxValue) Then iPrice(4) = CInt(tPrice4.Text)
+        If (FitsInteger(tPrice4.Text) = True) Then iPrice(4) = CInt(tPrice4.Text)
     End Sub
 
     Private Sub tPrice5_TextChanged(sender As Object, e As EventArgs) Handles tPrice5.TextChanged
-        If (IsNumeric(tPrice5.Text) = True AndAlso Math.Abs(CDbl(tPrice5.Text)) <= Integer.MaxValue) Then iPrice(5) = CInt(tPrice5.Text)
+        If (FitsInteger(tPrice5.Text) = True) Then iPrice(5) = CInt(tPrice5.Text)
     End Sub
 
     Private Sub tPrice6_TextChanged(sender As Object, e As EventArgs) Handles tPrice6.TextChanged
-        If (IsNumeric(tPrice6.Text) = True AndAlso Math.Abs(CDbl(tPrice6.Text)) <= Integer.MaxValue) Then iPrice(6) = CInt(tPrice6.Text)
+        If (FitsInteger(tPrice6.Text) = True) Then iPrice(6) = CInt(tPrice6.Text)
     End Sub
 
     Private Sub tPrice7_TextChanged(sender As Object, e As EventArgs) Handles tPrice7.TextChanged
-        If (IsNumeric(tPrice7.Text) = True AndAlso Math.Abs(CDbl(tPrice7.Text)) <= Integer.MaxValue) Then iPrice(7) = CInt(tPrice7.Text)
+        If (FitsInteger(tPrice7.Text) = True) Then iPrice(7) = CInt(tPrice7.Text)
     End Sub
 
     Private Sub tPrice8_TextChanged(sender As Object, e As EventArgs) Handles tPrice8.TextChanged
-        If (IsNumeric(tPrice8.Text) = True AndAlso Math.Abs(CDbl(tPrice8.Text)) <= Integer.MaxValue) Then iPrice(8) = CInt(tPrice8.Text)
+        If (FitsInteger(tPrice8.Text) = True) Then iPrice(8) = CInt(tPrice8.Text)
     End Sub
 
     Private Sub tPrice9_TextChanged(sender As Object, e As EventArgs) Handles tPrice9.TextChanged
-        If (IsNumeric(tPrice9.Text) = True AndAlso Math.Abs(CDbl(tPrice9.Text)) <= Integer.MaxValue) Then iPrice(9) = CInt(tPrice9.Text)
+        If (FitsInteger(tPrice9.Text) = True) Then iPrice(9) = CInt(tPrice9.Text)
     End Sub
 
     Private Sub tPrice10_TextChanged(sender As Object, e As EventArgs) Handles tPrice10.TextChanged
-        If (IsNumeric(tPrice10.Text) = True AndAlso Math.Abs(CDbl(tPrice10.Text)) <= Integer.MaxValue) Then iPrice(10) = CInt(tPrice10.Text)
+        If (FitsInteger(tPrice10.Text) = True) Then iPrice(10) = CInt(tPrice10.Text)
     End Sub
     ''' <summary>
     ''' All ten entries are overwritten, including unchanged ones. This is the only place the shared

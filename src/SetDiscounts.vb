@@ -24,7 +24,7 @@ Public Class SetDiscounts
 
         Dim bError As Boolean = True
         Dim iErrNo As Integer = 0
-        If IsNumeric(txtLimit1Percent.Text) = True AndAlso Math.Abs(CDbl(txtLimit1Percent.Text)) <= Integer.MaxValue Then
+        If FitsInteger(txtLimit1Percent.Text) = True Then
             ' CInt rounds decimals, so "7.5" is stored as 8. Entries that fail to parse stay 0.
             L1D = CInt(txtLimit1Percent.Text)
         Else
@@ -32,28 +32,28 @@ Public Class SetDiscounts
             iErrNo = 1
         End If
 
-        If IsNumeric(txtLimit2Percent.Text) = True AndAlso Math.Abs(CDbl(txtLimit2Percent.Text)) <= Integer.MaxValue Then
+        If FitsInteger(txtLimit2Percent.Text) = True Then
             L2D = CInt(txtLimit2Percent.Text)
         Else
             bError = False
             iErrNo = 1
         End If
 
-        If IsNumeric(txtlimit1amount.Text) = True AndAlso Math.Abs(CDbl(txtlimit1amount.Text)) <= Integer.MaxValue Then
+        If FitsInteger(txtlimit1amount.Text) = True Then
             L1A = CInt(txtlimit1amount.Text)
         Else
             bError = False
             iErrNo = 1
         End If
 
-        If IsNumeric(txtlimit2amount.Text) = True AndAlso Math.Abs(CDbl(txtlimit2amount.Text)) <= Integer.MaxValue Then
+        If FitsInteger(txtlimit2amount.Text) = True Then
             L2A = CInt(txtlimit2amount.Text)
         Else
             bError = False
             iErrNo = 1
         End If
 
-        If IsNumeric(txtMembershipPercent.Text) = True AndAlso Math.Abs(CDbl(txtMembershipPercent.Text)) <= Integer.MaxValue Then
+        If FitsInteger(txtMembershipPercent.Text) = True Then
             iMShip = CInt(txtMembershipPercent.Text)
         Else
             bError = False

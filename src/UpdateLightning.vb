@@ -94,53 +94,53 @@ Public Class UpdateLightning
     ''' typing "12" then "12a", or clearing the box, still saves 12.
     ''' </summary>
     Private Sub tPrice1_TextChanged(sender As Object, e As EventArgs) Handles tPrice1.TextChanged
-        If IsNumeric(tPrice1.Text) AndAlso Math.Abs(CDbl(tPrice1.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice1.Text) Then
             ' CInt rounds to the nearest even integer on a tie: "12.5" gives 12, "13.5" gives 14.
             iPrice(1) = CInt(tPrice1.Text)
         End If
     End Sub
     Private Sub tPrice2_TextChanged(sender As Object, e As EventArgs) Handles tPrice2.TextChanged
-        If IsNumeric(tPrice2.Text) AndAlso Math.Abs(CDbl(tPrice2.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice2.Text) Then
             iPrice(2) = CInt(tPrice2.Text)
         End If
     End Sub
     Private Sub tPrice3_TextChanged(sender As Object, e As EventArgs) Handles tPrice3.TextChanged
-        If IsNumeric(tPrice3.Text) AndAlso Math.Abs(CDbl(tPrice3.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice3.Text) Then
             iPrice(3) = CInt(tPrice3.Text)
         End If
     End Sub
     Private Sub tPrice4_TextChanged(sender As Object, e As EventArgs) Handles tPrice4.TextChanged
-        If IsNumeric(tPrice4.Text) AndAlso Math.Abs(CDbl(tPrice4.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice4.Text) Then
             iPrice(4) = CInt(tPrice4.Text)
         End If
     End Sub
     Private Sub tPrice5_TextChanged(sender As Object, e As EventArgs) Handles tPrice5.TextChanged
-        If IsNumeric(tPrice5.Text) AndAlso Math.Abs(CDbl(tPrice5.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice5.Text) Then
             iPrice(5) = CInt(tPrice5.Text)
         End If
     End Sub
     Private Sub tPrice6_TextChanged(sender As Object, e As EventArgs) Handles tPrice6.TextChanged
-        If IsNumeric(tPrice6.Text) AndAlso Math.Abs(CDbl(tPrice6.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice6.Text) Then
             iPrice(6) = CInt(tPrice6.Text)
         End If
     End Sub
     Private Sub tPrice7_TextChanged(sender As Object, e As EventArgs) Handles tPrice7.TextChanged
-        If IsNumeric(tPrice7.Text) AndAlso Math.Abs(CDbl(tPrice7.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice7.Text) Then
             iPrice(7) = CInt(tPrice7.Text)
         End If
     End Sub
     Private Sub tPrice8_TextChanged(sender As Object, e As EventArgs) Handles tPrice8.TextChanged
-        If IsNumeric(tPrice8.Text) AndAlso Math.Abs(CDbl(tPrice8.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice8.Text) Then
             iPrice(8) = CInt(tPrice8.Text)
         End If
     End Sub
     Private Sub tPrice9_TextChanged(sender As Object, e As EventArgs) Handles tPrice9.TextChanged
-        If IsNumeric(tPrice9.Text) AndAlso Math.Abs(CDbl(tPrice9.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice9.Text) Then
             iPrice(9) = CInt(tPrice9.Text)
         End If
     End Sub
     Private Sub tPrice10_TextChanged(sender As Object, e As EventArgs) Handles tPrice10.TextChanged
-        If IsNumeric(tPrice10.Text) AndAlso Math.Abs(CDbl(tPrice10.Text)) <= Integer.MaxValue Then
+        If FitsInteger(tPrice10.Text) Then
             iPrice(10) = CInt(tPrice10.Text)
         End If
     End Sub

@@ -64,34 +64,34 @@ Public Class UpdatePlumbing
         ' empty box, or a value outside the Integer range keeps the last accepted price. A numeric
         ' string is converted to Integer with rounding to even, so "12.5" gives 12 and "13.5"
         ' gives 14.
-        If IsNumeric(tPrice1.Text) AndAlso Math.Abs(CDbl(tPrice1.Text)) <= Integer.MaxValue Then iPrice(1) = tPrice1.Text
+        If FitsInteger(tPrice1.Text) Then iPrice(1) = tPrice1.Text
     End Sub
     Private Sub tPrice2_TextChanged(sender As Object, e As EventArgs) Handles tPrice2.TextChanged
-        If IsNumeric(tPrice2.Text) AndAlso Math.Abs(CDbl(tPrice2.Text)) <= Integer.MaxValue Then iPrice(2) = tPrice2.Text
+        If FitsInteger(tPrice2.Text) Then iPrice(2) = tPrice2.Text
     End Sub
     Private Sub tPrice3_TextChanged(sender As Object, e As EventArgs) Handles tPrice3.TextChanged
-        If IsNumeric(tPrice3.Text) AndAlso Math.Abs(CDbl(tPrice3.Text)) <= Integer.MaxValue Then iPrice(3) = tPrice3.Text
+        If FitsInteger(tPrice3.Text) Then iPrice(3) = tPrice3.Text
     End Sub
     Private Sub tPrice4_TextChanged(sender As Object, e As EventArgs) Handles tPrice4.TextChanged
-        If IsNumeric(tPrice4.Text) AndAlso Math.Abs(CDbl(tPrice4.Text)) <= Integer.MaxValue Then iPrice(4) = tPrice4.Text
+        If FitsInteger(tPrice4.Text) Then iPrice(4) = tPrice4.Text
     End Sub
     Private Sub tPrice5_TextChanged(sender As Object, e As EventArgs) Handles tPrice5.TextChanged
-        If IsNumeric(tPrice5.Text) AndAlso Math.Abs(CDbl(tPrice5.Text)) <= Integer.MaxValue Then iPrice(5) = tPrice5.Text
+        If FitsInteger(tPrice5.Text) Then iPrice(5) = tPrice5.Text
     End Sub
     Private Sub tPrice6_TextChanged(sender As Object, e As EventArgs) Handles tPrice6.TextChanged
-        If IsNumeric(tPrice6.Text) AndAlso Math.Abs(CDbl(tPrice6.Text)) <= Integer.MaxValue Then iPrice(6) = tPrice6.Text
+        If FitsInteger(tPrice6.Text) Then iPrice(6) = tPrice6.Text
     End Sub
     Private Sub tPrice7_TextChanged(sender As Object, e As EventArgs) Handles tPrice7.TextChanged
-        If IsNumeric(tPrice7.Text) AndAlso Math.Abs(CDbl(tPrice7.Text)) <= Integer.MaxValue Then iPrice(7) = tPrice7.Text
+        If FitsInteger(tPrice7.Text) Then iPrice(7) = tPrice7.Text
     End Sub
     Private Sub tPrice8_TextChanged(sender As Object, e As EventArgs) Handles tPrice8.TextChanged
-        If IsNumeric(tPrice8.Text) AndAlso Math.Abs(CDbl(tPrice8.Text)) <= Integer.MaxValue Then iPrice(8) = tPrice8.Text
+        If FitsInteger(tPrice8.Text) Then iPrice(8) = tPrice8.Text
     End Sub
     Private Sub tPrice9_TextChanged(sender As Object, e As EventArgs) Handles tPrice9.TextChanged
-        If IsNumeric(tPrice9.Text) AndAlso Math.Abs(CDbl(tPrice9.Text)) <= Integer.MaxValue Then iPrice(9) = tPrice9.Text
+        If FitsInteger(tPrice9.Text) Then iPrice(9) = tPrice9.Text
     End Sub
     Private Sub tPrice10_TextChanged(sender As Object, e As EventArgs) Handles tPrice10.TextChanged
-        If IsNumeric(tPrice10.Text) AndAlso Math.Abs(CDbl(tPrice10.Text)) <= Integer.MaxValue Then iPrice(10) = tPrice10.Text
+        If FitsInteger(tPrice10.Text) Then iPrice(10) = tPrice10.Text
     End Sub
 
     Private Sub SetNewItems()

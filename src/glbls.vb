@@ -15,4 +15,11 @@ Module glbls
     ''' The new department discount that CategoryChange hands to ItemPickCategories.
     ''' </summary>
     Public iCatChange As Integer
+
+    ''' <summary>
+    ''' True when s is numeric and CInt can take it, that is, it lies within the Integer range.
+    ''' </summary>
+    Public Function FitsInteger(s As String) As Boolean
+        Return IsNumeric(s) AndAlso Math.Abs(CDbl(s)) <= Integer.MaxValue
+    End Function
 End Module
