@@ -24,13 +24,13 @@ Partial Class ItemPickCategories
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ItemPickCategories))
         Me.Lighting = New System.Windows.Forms.Button()
-        Me.electricity = New System.Windows.Forms.Button()
+        Me.Carpentry = New System.Windows.Forms.Button()
         Me.Plumbing = New System.Windows.Forms.Button()
         Me.LightingDiscount = New System.Windows.Forms.Label()
-        Me.ElectricityDiscount = New System.Windows.Forms.Label()
+        Me.CarpentryDiscount = New System.Windows.Forms.Label()
         Me.PlumbingDiscount = New System.Windows.Forms.Label()
         Me.LightingChange = New System.Windows.Forms.Button()
-        Me.ElectricityChange = New System.Windows.Forms.Button()
+        Me.CarpentryChange = New System.Windows.Forms.Button()
         Me.PlumbingChange = New System.Windows.Forms.Button()
         Me.Back = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -44,14 +44,14 @@ Partial Class ItemPickCategories
         Me.Lighting.Text = "Lighting"
         Me.Lighting.UseVisualStyleBackColor = True
         '
-        'electricity
+        'Carpentry
         '
-        Me.electricity.Location = New System.Drawing.Point(201, 41)
-        Me.electricity.Name = "electricity"
-        Me.electricity.Size = New System.Drawing.Size(134, 25)
-        Me.electricity.TabIndex = 1
-        Me.electricity.Text = "Cerpentry"
-        Me.electricity.UseVisualStyleBackColor = True
+        Me.Carpentry.Location = New System.Drawing.Point(201, 41)
+        Me.Carpentry.Name = "Carpentry"
+        Me.Carpentry.Size = New System.Drawing.Size(134, 25)
+        Me.Carpentry.TabIndex = 1
+        Me.Carpentry.Text = "Cerpentry"
+        Me.Carpentry.UseVisualStyleBackColor = True
         '
         'Plumbing
         '
@@ -72,14 +72,14 @@ Partial Class ItemPickCategories
         Me.LightingDiscount.TabIndex = 3
         Me.LightingDiscount.Text = "10%"
         '
-        'ElectricityDiscount
+        'CarpentryDiscount
         '
-        Me.ElectricityDiscount.AutoSize = True
-        Me.ElectricityDiscount.Location = New System.Drawing.Point(209, 76)
-        Me.ElectricityDiscount.Name = "ElectricityDiscount"
-        Me.ElectricityDiscount.Size = New System.Drawing.Size(27, 13)
-        Me.ElectricityDiscount.TabIndex = 4
-        Me.ElectricityDiscount.Text = "10%"
+        Me.CarpentryDiscount.AutoSize = True
+        Me.CarpentryDiscount.Location = New System.Drawing.Point(209, 76)
+        Me.CarpentryDiscount.Name = "CarpentryDiscount"
+        Me.CarpentryDiscount.Size = New System.Drawing.Size(27, 13)
+        Me.CarpentryDiscount.TabIndex = 4
+        Me.CarpentryDiscount.Text = "10%"
         '
         'PlumbingDiscount
         '
@@ -99,14 +99,14 @@ Partial Class ItemPickCategories
         Me.LightingChange.Text = "Change"
         Me.LightingChange.UseVisualStyleBackColor = True
         '
-        'ElectricityChange
+        'CarpentryChange
         '
-        Me.ElectricityChange.Location = New System.Drawing.Point(201, 110)
-        Me.ElectricityChange.Name = "ElectricityChange"
-        Me.ElectricityChange.Size = New System.Drawing.Size(69, 38)
-        Me.ElectricityChange.TabIndex = 7
-        Me.ElectricityChange.Text = "Change"
-        Me.ElectricityChange.UseVisualStyleBackColor = True
+        Me.CarpentryChange.Location = New System.Drawing.Point(201, 110)
+        Me.CarpentryChange.Name = "CarpentryChange"
+        Me.CarpentryChange.Size = New System.Drawing.Size(69, 38)
+        Me.CarpentryChange.TabIndex = 7
+        Me.CarpentryChange.Text = "Change"
+        Me.CarpentryChange.UseVisualStyleBackColor = True
         '
         'PlumbingChange
         '
@@ -133,13 +133,13 @@ Partial Class ItemPickCategories
         Me.ClientSize = New System.Drawing.Size(535, 233)
         Me.Controls.Add(Me.Back)
         Me.Controls.Add(Me.PlumbingChange)
-        Me.Controls.Add(Me.ElectricityChange)
+        Me.Controls.Add(Me.CarpentryChange)
         Me.Controls.Add(Me.LightingChange)
         Me.Controls.Add(Me.PlumbingDiscount)
-        Me.Controls.Add(Me.ElectricityDiscount)
+        Me.Controls.Add(Me.CarpentryDiscount)
         Me.Controls.Add(Me.LightingDiscount)
         Me.Controls.Add(Me.Plumbing)
-        Me.Controls.Add(Me.electricity)
+        Me.Controls.Add(Me.Carpentry)
         Me.Controls.Add(Me.Lighting)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "ItemPickCategories"
@@ -150,13 +150,13 @@ Partial Class ItemPickCategories
     End Sub
 
     Friend WithEvents Lighting As Button
-    Friend WithEvents electricity As Button
+    Friend WithEvents Carpentry As Button
     Friend WithEvents Plumbing As Button
     Friend WithEvents LightingDiscount As Label
-    Friend WithEvents ElectricityDiscount As Label
+    Friend WithEvents CarpentryDiscount As Label
     Friend WithEvents PlumbingDiscount As Label
     Friend WithEvents LightingChange As Button
-    Friend WithEvents ElectricityChange As Button
+    Friend WithEvents CarpentryChange As Button
     Friend WithEvents PlumbingChange As Button
     Friend WithEvents Back As Button
 End Class

@@ -39,17 +39,15 @@ Public Class ItemPickCategories
 
     End Sub
 
-    Private Sub ElectricityChange_Click(sender As Object, e As EventArgs) Handles ElectricityChange.Click
-        ' Change electricity discount
+    Private Sub CarpentryChange_Click(sender As Object, e As EventArgs) Handles CarpentryChange.Click
+        ' Change carpentry discount
 
         Dim dcCh As New CategoryChange
         dcCh.Activate()
         rs = dcCh.ShowDialog() 'show change voucher form
 
         If rs = DialogResult.OK Then 'if change accepted, change label
-            ElectricityDiscount.Text = iCatChange & "%"
-            ' These controls drive the carpentry department, so the value goes to
-            ' iCarpenteryDiscount.
+            CarpentryDiscount.Text = iCatChange & "%"
             cDiscountDetails.iCarpenteryDiscount = iCatChange
         End If
 
@@ -69,7 +67,7 @@ Public Class ItemPickCategories
         frm.Show()
     End Sub
 
-    Private Sub electricity_Click(sender As Object, e As EventArgs) Handles electricity.Click
+    Private Sub Carpentry_Click(sender As Object, e As EventArgs) Handles Carpentry.Click
         ' Buying Carpentry items
 
         'open appropriate page

@@ -25,7 +25,7 @@ Partial Class mainPage
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(mainPage))
         Me.TypeOfDiscount = New System.Windows.Forms.Label()
         Me.Lighting = New System.Windows.Forms.Label()
-        Me.electricity = New System.Windows.Forms.Label()
+        Me.Carpentry = New System.Windows.Forms.Label()
         Me.Plumbing = New System.Windows.Forms.Label()
         Me.NumberOfItemsOne = New System.Windows.Forms.Label()
         Me.NumberOfItemsDiscountTwo = New System.Windows.Forms.Label()
@@ -40,16 +40,16 @@ Partial Class mainPage
         Me.SpecialDiscountsLabel = New System.Windows.Forms.Label()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.PlumbingTotal = New System.Windows.Forms.Label()
-        Me.ElectricityTotal = New System.Windows.Forms.Label()
+        Me.CarpentryTotal = New System.Windows.Forms.Label()
         Me.LightingTotal = New System.Windows.Forms.Label()
         Me.PlumbingDiscount = New System.Windows.Forms.Label()
-        Me.ElectricityDiscount = New System.Windows.Forms.Label()
+        Me.CarpentryDiscount = New System.Windows.Forms.Label()
         Me.LightingDiscount = New System.Windows.Forms.Label()
         Me.PlumbingSum = New System.Windows.Forms.Label()
-        Me.ElectricitySum = New System.Windows.Forms.Label()
+        Me.CarpentrySum = New System.Windows.Forms.Label()
         Me.LightingSum = New System.Windows.Forms.Label()
         Me.PlumbingItems = New System.Windows.Forms.Label()
-        Me.electricityitems = New System.Windows.Forms.Label()
+        Me.CarpentryItems = New System.Windows.Forms.Label()
         Me.LightingItems = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -120,14 +120,14 @@ Partial Class mainPage
         Me.Lighting.TabIndex = 1
         Me.Lighting.Text = "Lighting"
         '
-        'electricity
+        'Carpentry
         '
-        Me.electricity.AutoSize = True
-        Me.electricity.Location = New System.Drawing.Point(12, 75)
-        Me.electricity.Name = "electricity"
-        Me.electricity.Size = New System.Drawing.Size(58, 13)
-        Me.electricity.TabIndex = 2
-        Me.electricity.Text = "Carpentery"
+        Me.Carpentry.AutoSize = True
+        Me.Carpentry.Location = New System.Drawing.Point(12, 75)
+        Me.Carpentry.Name = "Carpentry"
+        Me.Carpentry.Size = New System.Drawing.Size(58, 13)
+        Me.Carpentry.TabIndex = 2
+        Me.Carpentry.Text = "Carpentery"
         '
         'Plumbing
         '
@@ -250,16 +250,16 @@ Partial Class mainPage
         '
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel2.Controls.Add(Me.PlumbingTotal)
-        Me.Panel2.Controls.Add(Me.ElectricityTotal)
+        Me.Panel2.Controls.Add(Me.CarpentryTotal)
         Me.Panel2.Controls.Add(Me.LightingTotal)
         Me.Panel2.Controls.Add(Me.PlumbingDiscount)
-        Me.Panel2.Controls.Add(Me.ElectricityDiscount)
+        Me.Panel2.Controls.Add(Me.CarpentryDiscount)
         Me.Panel2.Controls.Add(Me.LightingDiscount)
         Me.Panel2.Controls.Add(Me.PlumbingSum)
-        Me.Panel2.Controls.Add(Me.ElectricitySum)
+        Me.Panel2.Controls.Add(Me.CarpentrySum)
         Me.Panel2.Controls.Add(Me.LightingSum)
         Me.Panel2.Controls.Add(Me.PlumbingItems)
-        Me.Panel2.Controls.Add(Me.electricityitems)
+        Me.Panel2.Controls.Add(Me.CarpentryItems)
         Me.Panel2.Controls.Add(Me.LightingItems)
         Me.Panel2.Controls.Add(Me.Label7)
         Me.Panel2.Controls.Add(Me.Label6)
@@ -283,15 +283,15 @@ Partial Class mainPage
         Me.PlumbingTotal.TabIndex = 18
         Me.PlumbingTotal.Text = "0"
         '
-        'ElectricityTotal
+        'CarpentryTotal
         '
-        Me.ElectricityTotal.AutoSize = True
-        Me.ElectricityTotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ElectricityTotal.Location = New System.Drawing.Point(364, 61)
-        Me.ElectricityTotal.Name = "ElectricityTotal"
-        Me.ElectricityTotal.Size = New System.Drawing.Size(14, 13)
-        Me.ElectricityTotal.TabIndex = 17
-        Me.ElectricityTotal.Text = "0"
+        Me.CarpentryTotal.AutoSize = True
+        Me.CarpentryTotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CarpentryTotal.Location = New System.Drawing.Point(364, 61)
+        Me.CarpentryTotal.Name = "CarpentryTotal"
+        Me.CarpentryTotal.Size = New System.Drawing.Size(14, 13)
+        Me.CarpentryTotal.TabIndex = 17
+        Me.CarpentryTotal.Text = "0"
         '
         'LightingTotal
         '
@@ -312,14 +312,14 @@ Partial Class mainPage
         Me.PlumbingDiscount.TabIndex = 15
         Me.PlumbingDiscount.Text = "10%"
         '
-        'ElectricityDiscount
+        'CarpentryDiscount
         '
-        Me.ElectricityDiscount.AutoSize = True
-        Me.ElectricityDiscount.Location = New System.Drawing.Point(272, 61)
-        Me.ElectricityDiscount.Name = "ElectricityDiscount"
-        Me.ElectricityDiscount.Size = New System.Drawing.Size(27, 13)
-        Me.ElectricityDiscount.TabIndex = 14
-        Me.ElectricityDiscount.Text = "10%"
+        Me.CarpentryDiscount.AutoSize = True
+        Me.CarpentryDiscount.Location = New System.Drawing.Point(272, 61)
+        Me.CarpentryDiscount.Name = "CarpentryDiscount"
+        Me.CarpentryDiscount.Size = New System.Drawing.Size(27, 13)
+        Me.CarpentryDiscount.TabIndex = 14
+        Me.CarpentryDiscount.Text = "10%"
         '
         'LightingDiscount
         '
@@ -339,14 +339,14 @@ Partial Class mainPage
         Me.PlumbingSum.TabIndex = 12
         Me.PlumbingSum.Text = "0"
         '
-        'ElectricitySum
+        'CarpentrySum
         '
-        Me.ElectricitySum.AutoSize = True
-        Me.ElectricitySum.Location = New System.Drawing.Point(199, 61)
-        Me.ElectricitySum.Name = "ElectricitySum"
-        Me.ElectricitySum.Size = New System.Drawing.Size(13, 13)
-        Me.ElectricitySum.TabIndex = 11
-        Me.ElectricitySum.Text = "0"
+        Me.CarpentrySum.AutoSize = True
+        Me.CarpentrySum.Location = New System.Drawing.Point(199, 61)
+        Me.CarpentrySum.Name = "CarpentrySum"
+        Me.CarpentrySum.Size = New System.Drawing.Size(13, 13)
+        Me.CarpentrySum.TabIndex = 11
+        Me.CarpentrySum.Text = "0"
         '
         'LightingSum
         '
@@ -366,14 +366,14 @@ Partial Class mainPage
         Me.PlumbingItems.TabIndex = 9
         Me.PlumbingItems.Text = "0"
         '
-        'electricityitems
+        'CarpentryItems
         '
-        Me.electricityitems.AutoSize = True
-        Me.electricityitems.Location = New System.Drawing.Point(137, 61)
-        Me.electricityitems.Name = "electricityitems"
-        Me.electricityitems.Size = New System.Drawing.Size(13, 13)
-        Me.electricityitems.TabIndex = 8
-        Me.electricityitems.Text = "0"
+        Me.CarpentryItems.AutoSize = True
+        Me.CarpentryItems.Location = New System.Drawing.Point(137, 61)
+        Me.CarpentryItems.Name = "CarpentryItems"
+        Me.CarpentryItems.Size = New System.Drawing.Size(13, 13)
+        Me.CarpentryItems.TabIndex = 8
+        Me.CarpentryItems.Text = "0"
         '
         'LightingItems
         '
@@ -749,7 +749,7 @@ Partial Class mainPage
         Me.Controls.Add(Me.NumberOfItemsDiscountTwo)
         Me.Controls.Add(Me.NumberOfItemsOne)
         Me.Controls.Add(Me.Plumbing)
-        Me.Controls.Add(Me.electricity)
+        Me.Controls.Add(Me.Carpentry)
         Me.Controls.Add(Me.Lighting)
         Me.Controls.Add(Me.TypeOfDiscount)
         Me.Controls.Add(Me.mnMain)
@@ -778,7 +778,7 @@ Partial Class mainPage
 
     Friend WithEvents TypeOfDiscount As Label
     Friend WithEvents Lighting As Label
-    Friend WithEvents electricity As Label
+    Friend WithEvents Carpentry As Label
     Friend WithEvents Plumbing As Label
     Friend WithEvents NumberOfItemsOne As Label
     Friend WithEvents NumberOfItemsDiscountTwo As Label
@@ -811,16 +811,16 @@ Partial Class mainPage
     Friend WithEvents SetCategories As Button
     Friend WithEvents SetItemNumber As Button
     Friend WithEvents PlumbingTotal As Label
-    Friend WithEvents ElectricityTotal As Label
+    Friend WithEvents CarpentryTotal As Label
     Friend WithEvents LightingTotal As Label
     Friend WithEvents PlumbingDiscount As Label
-    Friend WithEvents ElectricityDiscount As Label
+    Friend WithEvents CarpentryDiscount As Label
     Friend WithEvents LightingDiscount As Label
     Friend WithEvents PlumbingSum As Label
-    Friend WithEvents ElectricitySum As Label
+    Friend WithEvents CarpentrySum As Label
     Friend WithEvents LightingSum As Label
     Friend WithEvents PlumbingItems As Label
-    Friend WithEvents electricityitems As Label
+    Friend WithEvents CarpentryItems As Label
     Friend WithEvents LightingItems As Label
     Friend WithEvents SetSpecial As Button
     Friend WithEvents lItemNumberDiscount As Label

@@ -14,14 +14,14 @@ Public Class mainPage
     ''' </summary>
     Private Sub ShowOrder()
         LightingDiscount.Text = glbls.cDiscountDetails.iLightingDiscount & "%"
-        ElectricityDiscount.Text = glbls.cDiscountDetails.iCarpenteryDiscount & "%"
+        CarpentryDiscount.Text = glbls.cDiscountDetails.iCarpenteryDiscount & "%"
         PlumbingDiscount.Text = glbls.cDiscountDetails.iPlumbingDiscount & "%"
         LightingItems.Text = glbls.cOrderDetails.iLightItemCount 'lighting
         LightingSum.Text = glbls.cOrderDetails.iLightSumBefore
         PlumbingItems.Text = glbls.cOrderDetails.iPlumbingItemCount 'plumbing
         PlumbingSum.Text = glbls.cOrderDetails.iPlumbingBefore
-        electricityitems.Text = glbls.cOrderDetails.iCapenterItemCount 'carpentry
-        ElectricitySum.Text = glbls.cOrderDetails.iCarpenterBefore
+        CarpentryItems.Text = glbls.cOrderDetails.iCapenterItemCount 'carpentry
+        CarpentrySum.Text = glbls.cOrderDetails.iCarpenterBefore
         UpdateDepartments()
         ' This runs after UpdateDepartments so that the regular-item sum and count from the
         ' text boxes are stored last.
@@ -127,7 +127,7 @@ Public Class mainPage
         ' trailing "%", which NoPrecentMark removes.
         glbls.cDiscountDetails.iLightingDiscount = glbls.cDiscountDetails.NoPrecentMark(LightingDiscount.Text)
         glbls.cDiscountDetails.iPlumbingDiscount = glbls.cDiscountDetails.NoPrecentMark(PlumbingDiscount.Text)
-        glbls.cDiscountDetails.iCarpenteryDiscount = glbls.cDiscountDetails.NoPrecentMark(ElectricityDiscount.Text)
+        glbls.cDiscountDetails.iCarpenteryDiscount = glbls.cDiscountDetails.NoPrecentMark(CarpentryDiscount.Text)
 
         If IsNumeric(txtRegAmount.Text) Then
             glbls.cOrderDetails.iGenItemCount = txtRegAmount.Text
@@ -145,7 +145,7 @@ Public Class mainPage
         ' text is converted implicitly to Integer.
         LightingItemCount = LightingItems.Text
         GenItemCount = glbls.cOrderDetails.iGenItemCount
-        CarperntryItemCount = electricityitems.Text
+        CarperntryItemCount = CarpentryItems.Text
         PlumbingItemCount = PlumbingItems.Text
         glbls.cOrderDetails.iTotalItemCount = GenItemCount + LightingItemCount + CarperntryItemCount + PlumbingItemCount
 
@@ -194,7 +194,7 @@ Public Class mainPage
 
     Private Sub SetOrderDetails()
         'first time its set departments
-        glbls.cOrderDetails.SetDepartments(LightingSum.Text, PlumbingSum.Text, ElectricitySum.Text, LightingItems.Text, PlumbingItems.Text, electricityitems.Text, glbls.cDiscountDetails.iLightingDiscount, glbls.cDiscountDetails.iCarpenteryDiscount, glbls.cDiscountDetails.iPlumbingDiscount)
+        glbls.cOrderDetails.SetDepartments(LightingSum.Text, PlumbingSum.Text, CarpentrySum.Text, LightingItems.Text, PlumbingItems.Text, CarpentryItems.Text, glbls.cDiscountDetails.iLightingDiscount, glbls.cDiscountDetails.iCarpenteryDiscount, glbls.cDiscountDetails.iPlumbingDiscount)
         glbls.cOrderDetails.SetGeneral(txtRegSum.Text, txtRegAmount.Text)
 
         glbls.cOrderDetails.SetItems(glbls.cDiscountDetails.iItemDiscount, glbls.cDiscountDetails.bHasSpecial)
@@ -219,11 +219,11 @@ Public Class mainPage
         ' The label texts are converted to numbers implicitly.
         LightingTotal.Text = LightingSum.Text - (LightingSum.Text * glbls.cDiscountDetails.iLightingDiscount) \ 100
         PlumbingTotal.Text = PlumbingSum.Text - (PlumbingSum.Text * glbls.cDiscountDetails.iPlumbingDiscount) \ 100
-        ElectricityTotal.Text = ElectricitySum.Text - (ElectricitySum.Text * glbls.cDiscountDetails.iCarpenteryDiscount) \ 100
+        CarpentryTotal.Text = CarpentrySum.Text - (CarpentrySum.Text * glbls.cDiscountDetails.iCarpenteryDiscount) \ 100
 
         glbls.cOrderDetails.iLightSumAfter = LightingTotal.Text
         glbls.cOrderDetails.iPlumbingAfter = PlumbingTotal.Text
-        glbls.cOrderDetails.iCarpenterAfter = ElectricityTotal.Text
+        glbls.cOrderDetails.iCarpenterAfter = CarpentryTotal.Text
 
         ' The department discount is before minus after. For example, 155 - 140 = 15.
         glbls.cOrderDetails.iLightningDiscount = glbls.cOrderDetails.iLightSumBefore - glbls.cOrderDetails.iLightSumAfter

@@ -23,7 +23,7 @@ Public Class OrderTests
     Private Shared Function Summary(main As mainPage) As String()
         Return {main.LightingItems.Text, main.LightingSum.Text, main.LightingDiscount.Text, main.LightingTotal.Text,
                 main.PlumbingItems.Text, main.PlumbingSum.Text, main.PlumbingDiscount.Text, main.PlumbingTotal.Text,
-                main.electricityitems.Text, main.ElectricitySum.Text}
+                main.CarpentryItems.Text, main.CarpentrySum.Text}
     End Function
 
     <Fact>
