@@ -102,8 +102,7 @@ Public Class LightningItems
     Private Function CalcTotal(sAmount As String, sPrice As String) As Integer
         ' This local iAmount hides the field of the same name, so working out a line total never
         ' changes the item count.
-        Dim iAmount, iTotal As Integer
-        Dim sVal As String
+        Dim iAmount As Integer
         If IsNumeric(sAmount) Then
             ' CInt rounds half to even, so "2.5" counts as 2 and "3.5" as 4. A product beyond
             ' Integer range throws OverflowException.
@@ -111,9 +110,7 @@ Public Class LightningItems
         Else
             iAmount = 0
         End If
-        sVal = sPrice
-        iTotal = iAmount * sVal
-        Return iTotal
+        Return iAmount * sPrice
     End Function
     Private Function CalcAmount() As Integer
         iAmount = 0

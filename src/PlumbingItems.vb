@@ -52,9 +52,8 @@ Public Class PlumbingItems
 
     End Sub
     ''' <summary>
-    ''' The line total is refreshed on every keystroke. The stored quantity changes only when the
-    ''' text is numeric, so cleared or invalid text shows a total of 0 but keeps the last numeric
-    ''' quantity.
+    ''' The line total is refreshed on every keystroke. Cleared or invalid text shows a total of 0
+    ''' and stores a quantity of 0.
     ''' </summary>
     Private Sub txtItem1_TextChanged(sender As Object, e As EventArgs) Handles txtItem1.TextChanged
 
@@ -134,8 +133,7 @@ Public Class PlumbingItems
         Else
             iAmount = 0
         End If
-        Dim iPrice As String = sPrice
-        CalcTotal = iAmount * iPrice
+        CalcTotal = iAmount * sPrice
 
     End Function
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' Edits go only to the private sItem and iPrice copies. They reach cItems.cPlumnbing only through
 ''' SetNewItems, so closing any other way leaves the shared list unchanged.

@@ -1,9 +1,9 @@
 Public Class mainPage
 
     Private Sub callCategories()
-        Dim pictureBox1 As New ItemPickCategories
-        pictureBox1.Activate()
-        Dim result As DialogResult = pictureBox1.ShowDialog()
+        Dim categoriesPage As New ItemPickCategories
+        categoriesPage.Activate()
+        Dim result As DialogResult = categoriesPage.ShowDialog()
 
         If result = Windows.Forms.DialogResult.OK Then ShowOrder() ' only update department descriptions on OK
 
@@ -79,9 +79,9 @@ Public Class mainPage
     End Sub
 
     Private Sub callSpecial()
-        Dim SetDisc As New SetSale
-        SetDisc.Activate()
-        Dim result As DialogResult = SetDisc.ShowDialog()
+        Dim salePage As New SetSale
+        salePage.Activate()
+        Dim result As DialogResult = salePage.ShowDialog()
 
         If result = Windows.Forms.DialogResult.OK Then
             ' The label keeps "no" when no special is set, because SetDiscountClass relies on that
@@ -150,10 +150,9 @@ Public Class mainPage
         glbls.cOrderDetails.iTotalItemCount = GenItemCount + LightingItemCount + CarperntryItemCount + PlumbingItemCount
 
         'special
-        Dim T As String = SpecialDiscount.Text
         ' A special is detected only through the label text: "no" or "No" means none. Any other
         ' text is parsed as a percentage, such as "15%" as written by callSpecial.
-        If T = "no" Or T = "No" Then
+        If SpecialDiscount.Text = "no" Or SpecialDiscount.Text = "No" Then
             glbls.cDiscountDetails.bHasSpecial = False
             glbls.cDiscountDetails.iSpecialDiscount = 0
         Else
@@ -171,7 +170,7 @@ Public Class mainPage
         glbls.cDiscountDetails.iItemsLowDiscount = glbls.cDiscountDetails.NoPrecentMark(glbls.cDiscountDetails.GetFirstWord(NumberOfItemsOne.Text))
         glbls.cDiscountDetails.iItemHighDiscount = glbls.cDiscountDetails.NoPrecentMark(glbls.cDiscountDetails.GetFirstWord(NumberOfItemsDiscountTwo.Text))
 
-        Dim x As Integer = glbls.cDiscountDetails.CheckItemDiscount(glbls.cOrderDetails.iTotalItemCount)
+        glbls.cDiscountDetails.CheckItemDiscount(glbls.cOrderDetails.iTotalItemCount)
     End Sub
 
     Private Sub initializeDiscountClass()
@@ -253,7 +252,7 @@ Public Class mainPage
             UpdateDepartments()
             'get discount by item #
 
-            Dim x As Integer = glbls.cDiscountDetails.CheckItemDiscount(glbls.cOrderDetails.iTotalItemCount)
+            glbls.cDiscountDetails.CheckItemDiscount(glbls.cOrderDetails.iTotalItemCount)
 
 
             glbls.cOrderDetails.SetItems(glbls.cDiscountDetails.iItemDiscount, glbls.cDiscountDetails.bHasSpecial)
