@@ -60,9 +60,9 @@ Public Class DiscountDetails
     Public iItemDiscount As Integer
 
     ''' <summary>
-    ''' Returns 0 when there is no trailing "%" or the rest is not numeric, since False converts to
-    ''' 0; "15%" gives 15 and "%" gives 0. CInt rounds halves to even, so "12.5%" gives 12. Values
-    ''' beyond the Integer range throw OverflowException.
+    ''' Returns 0 when there is no trailing "%" or the rest is not numeric; "15%" gives 15 and "%"
+    ''' gives 0. CInt rounds halves to even, so "12.5%" gives 12. Values beyond the Integer range
+    ''' throw OverflowException.
     ''' </summary>
     Public Function NoPrecentMark(s As String) As Integer
         ' check that the string ends with a percent mark "%" and if not returns 0
@@ -72,10 +72,10 @@ Public Class DiscountDetails
             If IsNumeric(s) = True Then
                 Return CInt(s)
             Else
-                Return False
+                Return 0
             End If
         Else
-            Return False
+            Return 0
         End If
     End Function
 
@@ -103,7 +103,7 @@ Public Class DiscountDetails
     Public Sub SetItemDiscount()
         'set the discount for the item
         If iItemDiscount < iItemsLowThreshold Then
-            iItemDiscount = False
+            iItemDiscount = 0
         ElseIf iItemDiscount < iItemsHighThreshold Then
             iItemDiscount = iItemsLowDiscount
         Else
@@ -124,7 +124,7 @@ Public Class DiscountDetails
 
         'if the high discount threshold is zero or the high discount is zero
         'make them equal to the low threshold and the low discount
-        If iItemsHighThreshold = False Or iItemHighDiscount = False Then
+        If iItemsHighThreshold = 0 Or iItemHighDiscount = 0 Then
             iItemsHighThreshold = iItemsLowThreshold
             iItemHighDiscount = iItemsLowDiscount
         End If
@@ -148,7 +148,7 @@ Public Class DiscountDetails
             CheckItemDiscount = 3
 
             If iItemCount < iItemsLowThreshold Then
-                iItemDiscount = False
+                iItemDiscount = 0
             ElseIf iItemCount < iItemsHighThreshold Then
                 iItemDiscount = iItemsLowDiscount
             Else
